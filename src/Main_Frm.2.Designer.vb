@@ -1,0 +1,61 @@
+Partial Class Main_Frm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RightStick_Left_Lbl As System.Windows.Forms.Label
+    Friend WithEvents RightStick_Up_Lbl As System.Windows.Forms.Label
+    Friend WithEvents RightStick_Down_Lbl As System.Windows.Forms.Label
+    Friend WithEvents LeftStick_Right_Lbl As System.Windows.Forms.Label
+    Friend WithEvents LeftStick_Left_Lbl As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Trigger_Left_Lbl As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Btn_Y_Lbl As System.Windows.Forms.Label
+    Friend WithEvents Btn_X_Lbl As System.Windows.Forms.Label
+    Friend WithEvents Btn_B_Lbl As System.Windows.Forms.Label
+    Friend WithEvents Btn_A_Lbl As System.Windows.Forms.Label
+    Friend WithEvents LeftStick_Up_Lbl As System.Windows.Forms.Label
+    Friend WithEvents Dpad_Left_Lbl As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LeftStick_Down_Lbl As System.Windows.Forms.Label
+    Friend WithEvents ValueLabel8 As System.Windows.Forms.Label
+    Friend WithEvents ValueLabel7 As System.Windows.Forms.Label
+    Friend WithEvents ValueLabel6 As System.Windows.Forms.Label
+    Friend WithEvents ValueLabel5 As System.Windows.Forms.Label
+    Friend WithEvents ValueLabel4 As System.Windows.Forms.Label
+    Friend WithEvents ValueLabel3 As System.Windows.Forms.Label
+    Friend WithEvents ValueLabel2 As System.Windows.Forms.Label
+    Friend WithEvents ValueLabel1 As System.Windows.Forms.Label
+    Friend WithEvents Tools_Tools As System.Windows.Forms.ToolStrip
+    Friend WithEvents Main_Mnu As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents Quit_Mnu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Config_Mnu As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents OpenConfig_Mnu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ConfigNew_Mnu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveConfig_Mnu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ModifyFileValue_Mnu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Config_Lst As System.Windows.Forms.ListBox
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Vibrate_Mnu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents XSBCommandLabel As System.Windows.Forms.Label
+    Friend WithEvents XBB_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XY_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XX_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XB_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XA_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XBP_Right_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XBP_Left_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XTG_Right_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XTG_Left_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XDP_Right_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XDP_Left_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XDP_Down_Cmd_Ttx As System.Windows.Forms.Label
+    Friend WithEvents XDP_Up_Cmd_Ttx As System.Windows.Forms.Label
+
+End Class
