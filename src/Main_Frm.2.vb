@@ -19,7 +19,7 @@ Partial Public Class Main_Frm
     ''' Built from NameFihUpdtSave, so that field must stay declared above this one, because field
     ''' initializers run in declaration order.
     ''' </summary>
-    Dim AdressFihUpdt As String = "https://updates.example/2016/updt/" & NameFihUpdtSave
+    Dim AdressFihUpdt As String = If(System.Configuration.ConfigurationManager.AppSettings("UpdateFolder"), "https://updates.example/2016/updt/") & NameFihUpdtSave
     Dim SiteUpdt As String = "https://updates.example/?page_id=281"
     'variables pour message de mise a jour
     Dim messageUPDT As String = "No update"
@@ -47,7 +47,7 @@ Partial Public Class Main_Frm
         XboxController.StopPolling()
     End Sub
 
-    Private Sub TimO_Tick(sender As Object, e As EventArgs) Handles TimO.Tick
+    Private Sub TimO_Tick(sender As Object, e As EventArgs) Handles RefreshTimer.Tick
         ' Runs once per timer tick, so a held input repeats its action on every tick. A stick
         ' direction only counts at full deflection, the Int16 extremes -32768 and 32767; anything
         ' short of that is treated as idle. Red marks a pressed input, Fuchsia an idle one in

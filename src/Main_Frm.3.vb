@@ -287,12 +287,13 @@ Partial Public Class Main_Frm
 
     ''' <summary>
     ''' Defaults: commands "0", alternate commands "n", speed values "500", and an empty handle.
-    ''' With an empty handle, saving is refused and Modify_Cmd launches nothing. Only Config_Lst is
-    ''' cleared here.
+    ''' With an empty handle, saving is refused and Modify_Cmd launches nothing. Config_Lst and
+    ''' XConfig_Lst are cleared here.
     ''' </summary>
     Private Sub ResetValue()
         Try
             Config_Lst.Items.Clear()
+            XConfig_Lst.Items.Clear()
             LS_Up_Cmd_Ttx.Text = "0"
             LS_Down_Cmd_Ttx.Text = "0"
             LS_Left_Cmd_Ttx.Text = "0"
