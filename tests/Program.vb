@@ -129,7 +129,7 @@ Public MustInherit Class Program
         OnUi(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty}))
     End Sub
 
-    ''' <summary>The first open form that answers Is, not yet answered.</summary>
+    ''' <summary>The first open form that is() picks and no one has answered yet.</summary>
     Private Shared Function Opened([is] As Func(Of Form, Boolean)) As Form
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(open) open.DialogResult = DialogResult.None AndAlso [is](open))
     End Function
