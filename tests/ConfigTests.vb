@@ -33,6 +33,12 @@ Public Class ConfigTests
              End Sub)
     End Sub
 
+    ''' <summary>Config > Save, answering its message, which it returns.</summary>
+    Private Function Save() As String
+        Later(Sub() Main.SaveConfig_Mnu.PerformClick())
+        Return Answer(DialogResult.OK)
+    End Function
+
     Private Function Texts(Of T As Control)(boxes As T()) As String()
         Return OnUi(Function() boxes.Select(Function(box) box.Text).ToArray())
     End Function
@@ -50,8 +56,7 @@ Public Class ConfigTests
     <Fact>
     Public Sub SaveWritesTheConfigPairAndTheGroupFiles()
         Fill("game")
-        Later(Sub() Main.SaveConfig_Mnu.PerformClick())
-        Assert.Equal("Config Save", Answer(DialogResult.OK))
+        Assert.Equal("Config Save", Save())
         Assert.Equal(Texts(Commands()).Concat(Texts(Values())), File.ReadAllLines(Path.Combine(Files, "game.ica")))
         Assert.Equal(Texts(Options()), File.ReadAllLines(Path.Combine(Files, "game.ica.aci")))
         Assert.Equal("game", File.ReadAllText(Path.Combine(Files, "abxy_hdl.txt")))
@@ -60,8 +65,7 @@ Public Class ConfigTests
     <Fact>
     Public Sub SaveWithoutHandleWritesNothing()
         Fill("")
-        Later(Sub() Main.SaveConfig_Mnu.PerformClick())
-        Assert.Equal("Name config First", Answer(DialogResult.OK))
+        Assert.Equal("Name config First", Save())
         Assert.Empty(Directory.GetFiles(Files, "*.ica*"))
     End Sub
 
@@ -69,8 +73,7 @@ Public Class ConfigTests
     Public Sub OpenRestoresASavedConfig()
         For Each handle As String In {"other", "game"}
             Fill(handle)
-            Later(Sub() Main.SaveConfig_Mnu.PerformClick())
-            Answer(DialogResult.OK)
+            Save()
         Next
         Dim saved = {Texts(Commands()), Texts(Options()), Texts(Values())}
         File.Delete(Path.Combine(Files, "abxy_hdl.txt"))
