@@ -50,8 +50,8 @@ Partial Public Class Main_Frm
     Private Sub TimO_Tick(sender As Object, e As EventArgs) Handles RefreshTimer.Tick
         ' Runs once per timer tick, so a held input repeats its action on every tick. A stick
         ' direction only counts at full deflection, the Int16 extremes -32768 and 32767; anything
-        ' short of that is treated as idle. Red marks a pressed input, Fuchsia an idle one in
-        ' mouse mode and Lime an idle one in command mode. Any exception skips the remaining
+        ' short of that is treated as idle. Red marks a pressed input, Fuchsia an idle one that
+        ' mouse mode takes over and Lime any other idle one. Any exception skips the remaining
         ' checks for this tick and is reported below; the next tick starts over.
         Try
             'valeurs actuelles controles
@@ -296,7 +296,7 @@ Partial Public Class Main_Frm
                 Call VibrateCTRL()
             Else
                 If MouseActive_Chk.Checked Then
-                    Bumper_Left_Lbl.ForeColor = Color.Fuchsia : Bumper_Right_Lbl.ForeColor = Color.Fuchsia : LeftStick_Click_Lbl.ForeColor = Color.Fuchsia
+                    Bumper_Left_Lbl.ForeColor = Color.Fuchsia : Bumper_Right_Lbl.ForeColor = Color.Fuchsia : LeftStick_Click_Lbl.ForeColor = Color.Fuchsia : Trigger_Left_Lbl.ForeColor = Color.Lime : Trigger_Right_Lbl.ForeColor = Color.Lime : Start_Btn_Lbl.ForeColor = Color.Lime : Back_Btn_Lbl.ForeColor = Color.Lime : Btn_A_Lbl.ForeColor = Color.Lime : Btn_B_Lbl.ForeColor = Color.Lime : Btn_X_Lbl.ForeColor = Color.Lime : Btn_Y_Lbl.ForeColor = Color.Lime : RightStick_Click_Lbl.ForeColor = Color.Lime
                 Else
                     Trigger_Left_Lbl.ForeColor = Color.Lime : Trigger_Right_Lbl.ForeColor = Color.Lime : Bumper_Left_Lbl.ForeColor = Color.Lime : Bumper_Right_Lbl.ForeColor = Color.Lime : Start_Btn_Lbl.ForeColor = Color.Lime : Back_Btn_Lbl.ForeColor = Color.Lime : Btn_A_Lbl.ForeColor = Color.Lime : Btn_B_Lbl.ForeColor = Color.Lime : Btn_X_Lbl.ForeColor = Color.Lime : Btn_Y_Lbl.ForeColor = Color.Lime : LeftStick_Click_Lbl.ForeColor = Color.Lime : RightStick_Click_Lbl.ForeColor = Color.Lime
                 End If

@@ -496,8 +496,8 @@ Partial Public Class Main_Frm
             VerifUpdateWeb = ReadStream.ReadToEnd()
             ReadStream.Close()
             ' Any difference from VersionUpdt, not only a newer one, announces an update. The
-            ' comparison is exact, so a trailing newline or space in the downloaded text also
-            ' counts as different.
+            ' downloaded text is read into an Integer, so it is compared as a number: a trailing
+            ' newline or space does not count, and text that is not a number throws here.
             If VerifUpdateWeb <> VersionUpdt Then
                 AnnonceUpdate()
             End If
