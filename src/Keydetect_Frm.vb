@@ -130,7 +130,7 @@ Public Class Keydetect_Frm
                 Case "Start_Btn_Lbl"
                     Main_Frm.SB_Cmd_Ttx.Text = e.KeyValue
                     VerfiyOptKey()
-                    Main_Frm.XSBCommandLabel.Text = OptKeyVal
+                    Main_Frm.XSB_Cmd_Ttx.Text = OptKeyVal
 
                 Case "Btn_A_Lbl"
                     Main_Frm.A_Cmd_Ttx.Text = e.KeyValue
@@ -280,7 +280,7 @@ Public Class Keydetect_Frm
                 Case "Start_Btn_Lbl"
                     Main_Frm.SB_Cmd_Ttx.Text = "0"
                     VerfiyOptKey()
-                    Main_Frm.XSBCommandLabel.Text = "n"
+                    Main_Frm.XSB_Cmd_Ttx.Text = "n"
 
                 Case "Btn_A_Lbl"
                     Main_Frm.A_Cmd_Ttx.Text = "0"

@@ -43,7 +43,7 @@ Partial Class Main_Frm
     Friend WithEvents Config_Lst As System.Windows.Forms.ListBox
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Vibrate_Mnu As System.Windows.Forms.ToolStripButton
-    Friend WithEvents XSBCommandLabel As System.Windows.Forms.Label
+    Friend WithEvents XSB_Cmd_Ttx As System.Windows.Forms.Label
     Friend WithEvents XBB_Cmd_Ttx As System.Windows.Forms.Label
     Friend WithEvents XY_Cmd_Ttx As System.Windows.Forms.Label
     Friend WithEvents XX_Cmd_Ttx As System.Windows.Forms.Label

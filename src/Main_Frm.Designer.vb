@@ -105,7 +105,7 @@ Partial Class Main_Frm
         Me.Vibrate_Mnu = New System.Windows.Forms.ToolStripButton()
         Me.RefreshTimer = New System.Windows.Forms.Timer(Me.components)
         Me.Config_Lst = New System.Windows.Forms.ListBox()
-        Me.XSBCommandLabel = New System.Windows.Forms.Label()
+        Me.XSB_Cmd_Ttx = New System.Windows.Forms.Label()
         Me.XBB_Cmd_Ttx = New System.Windows.Forms.Label()
         Me.XY_Cmd_Ttx = New System.Windows.Forms.Label()
         Me.XX_Cmd_Ttx = New System.Windows.Forms.Label()
@@ -1166,15 +1166,15 @@ Partial Class Main_Frm
         Me.Config_Lst.TabIndex = 165
         Me.Config_Lst.Visible = False
         '
-        'XSBCommandLabel
+        'XSB_Cmd_Ttx
         '
-        Me.XSBCommandLabel.AutoSize = True
-        Me.XSBCommandLabel.ForeColor = System.Drawing.Color.Gray
-        Me.XSBCommandLabel.Location = New System.Drawing.Point(429, 343)
-        Me.XSBCommandLabel.Name = "XSBCommandLabel"
-        Me.XSBCommandLabel.Size = New System.Drawing.Size(13, 13)
-        Me.XSBCommandLabel.TabIndex = 207
-        Me.XSBCommandLabel.Text = "n"
+        Me.XSB_Cmd_Ttx.AutoSize = True
+        Me.XSB_Cmd_Ttx.ForeColor = System.Drawing.Color.Gray
+        Me.XSB_Cmd_Ttx.Location = New System.Drawing.Point(429, 343)
+        Me.XSB_Cmd_Ttx.Name = "XSB_Cmd_Ttx"
+        Me.XSB_Cmd_Ttx.Size = New System.Drawing.Size(13, 13)
+        Me.XSB_Cmd_Ttx.TabIndex = 207
+        Me.XSB_Cmd_Ttx.Text = "n"
         '
         'XBB_Cmd_Ttx
         '
@@ -1487,7 +1487,7 @@ Partial Class Main_Frm
         Me.Controls.Add(Me.MouseActive_Chk)
         Me.Controls.Add(Me.CursorPosition_Lbl)
         Me.Controls.Add(Me.XConfig_Lst)
-        Me.Controls.Add(Me.XSBCommandLabel)
+        Me.Controls.Add(Me.XSB_Cmd_Ttx)
         Me.Controls.Add(Me.XBB_Cmd_Ttx)
         Me.Controls.Add(Me.XY_Cmd_Ttx)
         Me.Controls.Add(Me.XX_Cmd_Ttx)

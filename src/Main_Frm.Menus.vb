@@ -195,7 +195,7 @@ Partial Public Class Main_Frm
             XX_Cmd_Ttx.Text = Me.XConfig_Lst.Items.Item(20).ToString
             XY_Cmd_Ttx.Text = Me.XConfig_Lst.Items.Item(21).ToString
             XBB_Cmd_Ttx.Text = Me.XConfig_Lst.Items.Item(22).ToString
-            XSBCommandLabel.Text = Me.XConfig_Lst.Items.Item(23).ToString
+            XSB_Cmd_Ttx.Text = Me.XConfig_Lst.Items.Item(23).ToString
             ' Pushes the loaded values out to the per-group files right away.
             ModifyFile()
         Catch ex As Exception
@@ -270,7 +270,7 @@ Partial Public Class Main_Frm
                 Writer2.WriteLine(XX_Cmd_Ttx.Text)
                 Writer2.WriteLine(XY_Cmd_Ttx.Text)
                 Writer2.WriteLine(XBB_Cmd_Ttx.Text)
-                Writer2.WriteLine(XSBCommandLabel.Text)
+                Writer2.WriteLine(XSB_Cmd_Ttx.Text)
                 Writer2.Close()
                 ' Refreshes the per-group files so they match the profile just saved.
                 ModifyFile()
@@ -341,7 +341,7 @@ Partial Public Class Main_Frm
             XX_Cmd_Ttx.Text = "n"
             XY_Cmd_Ttx.Text = "n"
             XBB_Cmd_Ttx.Text = "n"
-            XSBCommandLabel.Text = "n"
+            XSB_Cmd_Ttx.Text = "n"
             Stick_Left_Val_Txt.Text = "500"
             Stick_Right_Val_Txt.Text = "500"
             ABXY_Val_Txt.Text = "500"

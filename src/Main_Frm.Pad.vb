@@ -263,7 +263,7 @@ Partial Public Class Main_Frm
                 Call VibrateCTRL()
             ElseIf _selectedController.IsStartPressed Then
                 Start_Btn_Lbl.ForeColor = Color.Red : ValueLabel6.Text = _selectedController.IsStartPressed
-                Modify_Cmd("abxy_cmd.txt", SB_Cmd_Ttx.Text, XSBCommandLabel.Text, "abxy.exe")
+                Modify_Cmd("abxy_cmd.txt", SB_Cmd_Ttx.Text, XSB_Cmd_Ttx.Text, "abxy.exe")
                 Call VibrateCTRL()
             ElseIf _selectedController.IsAPressed Then
                 Btn_A_Lbl.ForeColor = Color.Red : ValueLabel8.Text = _selectedController.IsAPressed

@@ -12,7 +12,7 @@ Public Class ConfigTests
     End Function
 
     Private Function Options() As Label()
-        Return OnUi(Function() New Label() {Main.XLS_Up_Cmd_Ttx, Main.XLS_Down_Cmd_Ttx, Main.XLS_Left_Cmd_Ttx, Main.XLS_Right_Cmd_Ttx, Main.XLS_Click_Cmd_Ttx, Main.XRS_Up_Cmd_Ttx, Main.XRS_Down_Cmd_Ttx, Main.XRS_Left_Cmd_Ttx, Main.XRS_Right_Cmd_Ttx, Main.XRS_Click_Cmd_Ttx, Main.XDP_Up_Cmd_Ttx, Main.XDP_Down_Cmd_Ttx, Main.XDP_Left_Cmd_Ttx, Main.XDP_Right_Cmd_Ttx, Main.XTG_Left_Cmd_Ttx, Main.XTG_Right_Cmd_Ttx, Main.XBP_Left_Cmd_Ttx, Main.XBP_Right_Cmd_Ttx, Main.XA_Cmd_Ttx, Main.XB_Cmd_Ttx, Main.XX_Cmd_Ttx, Main.XY_Cmd_Ttx, Main.XBB_Cmd_Ttx, Main.XSBCommandLabel})
+        Return OnUi(Function() New Label() {Main.XLS_Up_Cmd_Ttx, Main.XLS_Down_Cmd_Ttx, Main.XLS_Left_Cmd_Ttx, Main.XLS_Right_Cmd_Ttx, Main.XLS_Click_Cmd_Ttx, Main.XRS_Up_Cmd_Ttx, Main.XRS_Down_Cmd_Ttx, Main.XRS_Left_Cmd_Ttx, Main.XRS_Right_Cmd_Ttx, Main.XRS_Click_Cmd_Ttx, Main.XDP_Up_Cmd_Ttx, Main.XDP_Down_Cmd_Ttx, Main.XDP_Left_Cmd_Ttx, Main.XDP_Right_Cmd_Ttx, Main.XTG_Left_Cmd_Ttx, Main.XTG_Right_Cmd_Ttx, Main.XBP_Left_Cmd_Ttx, Main.XBP_Right_Cmd_Ttx, Main.XA_Cmd_Ttx, Main.XB_Cmd_Ttx, Main.XX_Cmd_Ttx, Main.XY_Cmd_Ttx, Main.XBB_Cmd_Ttx, Main.XSB_Cmd_Ttx})
     End Function
 
     Private Function Values() As TextBox()

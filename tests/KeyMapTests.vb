@@ -37,7 +37,7 @@ Public Class KeyMapTests
         Press(Keys.B)
         OnUi(Sub()
                  Assert.Equal("66", Main.SB_Cmd_Ttx.Text)
-                 Assert.Equal("c", Main.XSBCommandLabel.Text)
+                 Assert.Equal("c", Main.XSB_Cmd_Ttx.Text)
              End Sub)
         Click(Main.LeftStick_Up_Lbl)
         Press(Keys.Space)
