@@ -27,9 +27,9 @@ Partial Public Class Main_Frm
         If up Then
             ' 120 is one wheel notch in Windows units. For example, clicks = 3 sends 360. A
             ' negative amount scrolls the other way.
-            mouse_event(CInt(MOUSEEVENTF_WHEEL), 0, 0, clicks * CInt(120), 0)
+            mouse_event(MOUSEEVENTF_WHEEL, 0, 0, clicks * 120, 0)
         Else
-            mouse_event(CInt(MOUSEEVENTF_WHEEL), 0, 0, (-clicks * CInt(120)), 0)
+            mouse_event(MOUSEEVENTF_WHEEL, 0, 0, -clicks * 120, 0)
         End If
     End Sub
 
@@ -124,7 +124,7 @@ Partial Public Class Main_Frm
                 Exit Sub
             End If
             ' An empty FileName means the dialog was closed without a choice.
-            If Len(ofileOpn.FileName) = CInt(0) Then Exit Sub
+            If Len(ofileOpn.FileName) = 0 Then Exit Sub
             Dim TxtMnfestNAme = ofileOpn.FileName()
             ResetValue()
             Config_Lst.Items.AddRange(System.IO.File.ReadAllLines(TxtMnfestNAme))

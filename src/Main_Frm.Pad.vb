@@ -335,19 +335,18 @@ Partial Public Class Main_Frm
         Dim Pos As Point
         GetCursorPos(Pos)
         Cursor.Position = Pos
-        ' mouse_event flags 2 and 4 are left button down then up, sent together, so holding the
-        ' bumper gives one full click per tick rather than a drag.
-        mouse_event(2, 0, 0, 0, 0)
-        mouse_event(4, 0, 0, 0, 0)
+        ' Left button down then up, sent together, so holding the bumper gives one full click per
+        ' tick rather than a drag.
+        mouse_event(MOUSEEVENTF_LEFTDOWN, 0, 0, 0, 0)
+        mouse_event(MOUSEEVENTF_LEFTUP, 0, 0, 0, 0)
     End Sub
     Private Sub ClickRight()
 
         Dim Pos As Point
         GetCursorPos(Pos)
         Cursor.Position = Pos
-        ' Flags 8 and 16 are right button down and up.
-        mouse_event(8, 0, 0, 0, 0)
-        mouse_event(16, 0, 0, 0, 0)
+        mouse_event(MOUSEEVENTF_RIGHTDOWN, 0, 0, 0, 0)
+        mouse_event(MOUSEEVENTF_RIGHTUP, 0, 0, 0, 0)
     End Sub
     Private Sub ClickMiddle()
 
