@@ -6,17 +6,9 @@ Public Class Keydetect_Frm
 
     Private Sub Keydetect_Frm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim x, y As Integer
-
             ' Places the dialog relative to the main window's top-left corner. For example, a main
             ' window at (100, 50) puts the dialog at (260, 160).
-            x = Main_Frm.Location.X
-            y = Main_Frm.Location.Y
-
-            x = x + 160
-            y = y + 110
-
-            Me.Location = New Point(x, y)
+            Me.Location = New Point(Main_Frm.Location.X + 160, Main_Frm.Location.Y + 110)
 
         Catch ex As Exception
             ' Errors go to the main form's alert with the method name as a tag and the message

@@ -29,16 +29,13 @@ Partial Public Class Main_Frm
 
         Dim MsgError As String
         Dim titolo As String
-        Dim sezione As String
         Dim dirError As String = Application.StartupPath + "\errorFile.log"
 
         MsgError = "Error! The program will continue." & vbCrLf & "Open, error log file?"
-        MsgError = MsgError & vbCrLf & "[" & Application.StartupPath + "\errorFile.log" & "]"
+        MsgError = MsgError & vbCrLf & "[" & dirError & "]"
         titolo = "360ControL - Error -"
 
         Dim rispostaBTN As DialogResult
-
-        sezione = numERROR
 
         ' AppendText creates the log if it is missing; each call adds one block and keeps earlier
         ' entries.
@@ -68,7 +65,7 @@ Partial Public Class Main_Frm
 
         End If
 
-        Return (sezione)
+        Return numERROR
 
     End Function
 

@@ -132,10 +132,9 @@ Partial Public Class Main_Frm
             ' alternate commands. If the .aci file is missing, this throws after Config_Lst has
             ' already been filled.
             XConfig_Lst.Items.AddRange(System.IO.File.ReadAllLines(TxtMnfestNAme & ".aci"))
-            Dim TxtFchNme = System.IO.Path.GetFileNameWithoutExtension(TxtMnfestNAme)
             ' The handle becomes the file name without extension. Saving then writes to DirCMD,
             ' even if the profile was opened from another folder.
-            Handle_Txt.Text = TxtFchNme
+            Handle_Txt.Text = System.IO.Path.GetFileNameWithoutExtension(TxtMnfestNAme)
             ofileOpn = Nothing
             ' Indices 0 to 23 are the button and stick commands and 24 to 30 are the speed values.
             ' The order must match the WriteLine order in SaveConfig_Mnu_Click exactly. A shorter
@@ -505,9 +504,7 @@ Partial Public Class Main_Frm
             ' Only WebException is caught here. On a failed download an empty file is left in
             ' place of the version file. Errors from File.Exists, Kill or the reader are not
             ' handled in this method.
-            Dim Chek As FileStream
-            Chek = File.Create(FolderTemp & "\" & NameFihUpdtSave)
-            Chek.Close()
+            File.Create(FolderTemp & "\" & NameFihUpdtSave).Close()
             MessageBox.Show(messageUPDTerror, messageVerifUpdt, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -530,9 +527,7 @@ Partial Public Class Main_Frm
                 MessageBox.Show(messageUPDT, messageVerifUpdt, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Catch ex As Net.WebException
-            Dim Chek As FileStream
-            Chek = File.Create(FolderTemp & "\" & NameFihUpdtSave)
-            Chek.Close()
+            File.Create(FolderTemp & "\" & NameFihUpdtSave).Close()
             MessageBox.Show(messageUPDTerror, messageVerifUpdt, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
