@@ -125,16 +125,16 @@ Partial Public Class Main_Frm
             End If
             ' An empty FileName means the dialog was closed without a choice.
             If Len(ofileOpn.FileName) = 0 Then Exit Sub
-            Dim TxtMnfestNAme = ofileOpn.FileName()
+            Dim ConfigFileName = ofileOpn.FileName()
             ResetValue()
-            Config_Lst.Items.AddRange(System.IO.File.ReadAllLines(TxtMnfestNAme))
+            Config_Lst.Items.AddRange(System.IO.File.ReadAllLines(ConfigFileName))
             ' A profile is a pair of files: name.ica, and name.ica.aci beside it holding 24
             ' alternate commands. If the .aci file is missing, this throws after Config_Lst has
             ' already been filled.
-            XConfig_Lst.Items.AddRange(System.IO.File.ReadAllLines(TxtMnfestNAme & ".aci"))
+            XConfig_Lst.Items.AddRange(System.IO.File.ReadAllLines(ConfigFileName & ".aci"))
             ' The handle becomes the file name without extension. Saving then writes to DirCMD,
             ' even if the profile was opened from another folder.
-            Handle_Txt.Text = System.IO.Path.GetFileNameWithoutExtension(TxtMnfestNAme)
+            Handle_Txt.Text = System.IO.Path.GetFileNameWithoutExtension(ConfigFileName)
             ofileOpn = Nothing
             ' Indices 0 to 23 are the button and stick commands and 24 to 30 are the speed values.
             ' The order must match the WriteLine order in SaveConfig_Mnu_Click exactly. A shorter
