@@ -18,7 +18,7 @@ Public Class Keydetect_Frm
     End Sub
 
     ''' <summary>
-    ''' Holds "s", "c" or "n" and is set only by VerfiyOptKey.
+    ''' Holds "s", "c" or "n" and is set only by VerifyOptKey.
     ''' </summary>
     Private OptKeyVal As String
 
@@ -40,105 +40,105 @@ Public Class Keydetect_Frm
                     Main_Frm.LS_Up_Cmd_Ttx.Text = e.KeyValue
                     ' Must run before OptKeyVal is read, since OptKeyVal stays Nothing until the
                     ' first call and otherwise keeps the previous state.
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Up_Cmd_Ttx.Text = OptKeyVal
                 Case "LeftStick_Down_Lbl"
                     Main_Frm.LS_Down_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Down_Cmd_Ttx.Text = OptKeyVal
                 Case "LeftStick_Left_Lbl"
                     Main_Frm.LS_Left_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Left_Cmd_Ttx.Text = OptKeyVal
                 Case "LeftStick_Right_Lbl"
                     Main_Frm.LS_Right_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Right_Cmd_Ttx.Text = OptKeyVal
                 Case "LeftStick_Click_Lbl"
                     Main_Frm.LS_Click_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Click_Cmd_Ttx.Text = OptKeyVal
 
                 Case "RightStick_Up_Lbl"
                     Main_Frm.RS_Up_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Up_Cmd_Ttx.Text = OptKeyVal
                 Case "RightStick_Down_Lbl"
                     Main_Frm.RS_Down_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Down_Cmd_Ttx.Text = OptKeyVal
                 Case "RightStick_Left_Lbl"
                     Main_Frm.RS_Left_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Left_Cmd_Ttx.Text = OptKeyVal
                 Case "RightStick_Right_Lbl"
                     Main_Frm.RS_Right_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Right_Cmd_Ttx.Text = OptKeyVal
                 Case "RightStick_Click_Lbl"
                     Main_Frm.RS_Click_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Click_Cmd_Ttx.Text = OptKeyVal
 
                 Case "Dpad_Up_Lbl"
                     Main_Frm.DP_Up_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XDP_Up_Cmd_Ttx.Text = OptKeyVal
                 Case "Dpad_Down_Lbl"
                     Main_Frm.DP_Down_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XDP_Down_Cmd_Ttx.Text = OptKeyVal
                 Case "Dpad_Left_Lbl"
                     Main_Frm.DP_Left_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XDP_Left_Cmd_Ttx.Text = OptKeyVal
                 Case "Dpad_Right_Lbl"
                     Main_Frm.DP_Right_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XDP_Right_Cmd_Ttx.Text = OptKeyVal
 
                 Case "Trigger_Left_Lbl"
                     Main_Frm.TG_Left_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XTG_Left_Cmd_Ttx.Text = OptKeyVal
                 Case "Trigger_Right_Lbl"
                     Main_Frm.TG_Right_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XTG_Right_Cmd_Ttx.Text = OptKeyVal
 
                 Case "Bumper_Left_Lbl"
                     Main_Frm.BP_Left_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XBP_Left_Cmd_Ttx.Text = OptKeyVal
                 Case "Bumper_Right_Lbl"
                     Main_Frm.BP_Right_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XBP_Right_Cmd_Ttx.Text = OptKeyVal
 
                 Case "Back_Btn_Lbl"
                     Main_Frm.BB_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XBB_Cmd_Ttx.Text = OptKeyVal
                 Case "Start_Btn_Lbl"
                     Main_Frm.SB_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XSB_Cmd_Ttx.Text = OptKeyVal
 
                 Case "Btn_A_Lbl"
                     Main_Frm.A_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XA_Cmd_Ttx.Text = OptKeyVal
                 Case "Btn_B_Lbl"
                     Main_Frm.B_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XB_Cmd_Ttx.Text = OptKeyVal
                 Case "Btn_X_Lbl"
                     Main_Frm.X_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XX_Cmd_Ttx.Text = OptKeyVal
                 Case "Btn_Y_Lbl"
                     Main_Frm.Y_Cmd_Ttx.Text = e.KeyValue
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XY_Cmd_Ttx.Text = OptKeyVal
 
             End Select
@@ -158,7 +158,7 @@ Public Class Keydetect_Frm
     ''' Shift wins over Ctrl if both are somehow checked. The result is "s" for Shift, "c" for Ctrl
     ''' and "n" for none.
     ''' </summary>
-    Private Sub VerfiyOptKey()
+    Private Sub VerifyOptKey()
         If Shift_Chk.Checked = True Then
             OptKeyVal = "s"
         ElseIf Ctrl_Chk.Checked = True Then
@@ -181,7 +181,7 @@ Public Class Keydetect_Frm
     End Sub
 
     ''' <summary>
-    ''' Reset always stores key "0" and option "n", whatever the check boxes show. The VerfiyOptKey
+    ''' Reset always stores key "0" and option "n", whatever the check boxes show. The VerifyOptKey
     ''' result is not read here.
     ''' </summary>
     Private Sub ResetCommand_Lbl_Click(sender As Object, e As EventArgs) Handles ResetCommand_Lbl.Click
@@ -190,105 +190,105 @@ Public Class Keydetect_Frm
 
                 Case "LeftStick_Up_Lbl"
                     Main_Frm.LS_Up_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Up_Cmd_Ttx.Text = "n"
                 Case "LeftStick_Down_Lbl"
                     Main_Frm.LS_Down_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Down_Cmd_Ttx.Text = "n"
                 Case "LeftStick_Left_Lbl"
                     Main_Frm.LS_Left_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Left_Cmd_Ttx.Text = "n"
                 Case "LeftStick_Right_Lbl"
                     Main_Frm.LS_Right_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Right_Cmd_Ttx.Text = "n"
                 Case "LeftStick_Click_Lbl"
                     Main_Frm.LS_Click_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XLS_Click_Cmd_Ttx.Text = "n"
 
                 Case "RightStick_Up_Lbl"
                     Main_Frm.RS_Up_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Up_Cmd_Ttx.Text = "n"
                 Case "RightStick_Down_Lbl"
                     Main_Frm.RS_Down_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Down_Cmd_Ttx.Text = "n"
                 Case "RightStick_Left_Lbl"
                     Main_Frm.RS_Left_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Left_Cmd_Ttx.Text = "n"
                 Case "RightStick_Right_Lbl"
                     Main_Frm.RS_Right_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Right_Cmd_Ttx.Text = "n"
                 Case "RightStick_Click_Lbl"
                     Main_Frm.RS_Click_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XRS_Click_Cmd_Ttx.Text = "n"
 
                 Case "Dpad_Up_Lbl"
                     Main_Frm.DP_Up_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XDP_Up_Cmd_Ttx.Text = "n"
                 Case "Dpad_Down_Lbl"
                     Main_Frm.DP_Down_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XDP_Down_Cmd_Ttx.Text = "n"
                 Case "Dpad_Left_Lbl"
                     Main_Frm.DP_Left_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XDP_Left_Cmd_Ttx.Text = "n"
                 Case "Dpad_Right_Lbl"
                     Main_Frm.DP_Right_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XDP_Right_Cmd_Ttx.Text = "n"
 
                 Case "Trigger_Left_Lbl"
                     Main_Frm.TG_Left_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XTG_Left_Cmd_Ttx.Text = "n"
                 Case "Trigger_Right_Lbl"
                     Main_Frm.TG_Right_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XTG_Right_Cmd_Ttx.Text = "n"
 
                 Case "Bumper_Left_Lbl"
                     Main_Frm.BP_Left_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XBP_Left_Cmd_Ttx.Text = "n"
                 Case "Bumper_Right_Lbl"
                     Main_Frm.BP_Right_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XBP_Right_Cmd_Ttx.Text = "n"
 
                 Case "Back_Btn_Lbl"
                     Main_Frm.BB_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XBB_Cmd_Ttx.Text = "n"
                 Case "Start_Btn_Lbl"
                     Main_Frm.SB_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XSB_Cmd_Ttx.Text = "n"
 
                 Case "Btn_A_Lbl"
                     Main_Frm.A_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XA_Cmd_Ttx.Text = "n"
                 Case "Btn_B_Lbl"
                     Main_Frm.B_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XB_Cmd_Ttx.Text = "n"
                 Case "Btn_X_Lbl"
                     Main_Frm.X_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XX_Cmd_Ttx.Text = "n"
                 Case "Btn_Y_Lbl"
                     Main_Frm.Y_Cmd_Ttx.Text = "0"
-                    VerfiyOptKey()
+                    VerifyOptKey()
                     Main_Frm.XY_Cmd_Ttx.Text = "n"
 
             End Select
